@@ -13,7 +13,7 @@ Public Class Form1
 
     Private Sub BtnProcess_Click(sender As Object, e As EventArgs) Handles BtnProcess.Click
         Dim Avg As Double
-        Dim Max As Single, Min As Single, Sum As Single
+        Dim Max As Single, Min As Single, Sum As Double
         Dim i As Single
         For i = 1 To 20
             Sum += Score(i - 1)

@@ -1,0 +1,124 @@
+Imports case01
+
+''' <summary>The bank screens, each opened from the main menu as a user opens it.</summary>
+Public Class BankTests
+    Inherits UiTest
+
+    Private Const NotFound = "ไม่พบเลขที่บัญชีดังกล่าว...."
+    Private Const Account1 = """00001"",""name"",""phone"",1500,""Active"""
+    Private Const Account2 = """00002"",""other"",""0899"",900,""Active"""
+    Private ReadOnly Menu As New menuMain()
+
+    Public Sub New()
+        Menu.Show()
+    End Sub
+
+    Private Function Open(Of T As Form)(button As String) As T
+        Click(Menu, button)
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    Private Sub Seed()
+        IO.File.WriteAllLines(Drive("acc-mas.txt"), {Account1, Account2})
+    End Sub
+
+    Private Function Lines(file As String) As String()
+        Return IO.File.ReadAllLines(Drive(file))
+    End Function
+
+    <Fact>
+    Public Sub MainMenuOpensEachScreen()
+        For i = 1 To 5
+            Click(Menu, "cmdMenu" & i)
+        Next
+        Assert.Equal({"menu1", "menu2", "menu3", "menu4", "menu5"},
+                     Application.OpenForms.OfType(Of Form).Select(Function(f) f.Name).Where(Function(n) n <> "menuMain").OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub OpenAccountWritesMasterAndTransaction()
+        Dim s = Open(Of menu1)("cmdMenu1")
+        Type(s.Controls("TextAcc_no"), "00001")
+        Type(s.Controls("TextName"), "name")
+        Type(s.Controls("TextTel"), "phone")
+        Type(s.Controls("TextAmount"), "1500")
+        Assert.Equal("1,500.00", s.Controls("TextAmount").Text)
+        Click(s, "cmdSave")
+        Assert.Equal({"""00001"",""name"",""phone"",1500,""Active"""}, Lines("acc-mas.txt"))
+        Assert.Matches("^""00001"",""[^""]+"",""[^""]+"",""C"",1500$", Lines("acc-trn.txt").Single())
+        Assert.Equal({"บันทึกข้อมูลเรียบร้อยแล้ว..."}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub OpenAccountRefusesTakenShortNumbersAndSmallAmounts()
+        Seed()
+        Dim s = Open(Of menu1)("cmdMenu1")
+        Type(s.Controls("TextAcc_no"), "00001")
+        Assert.False(s.Controls("TextName").Enabled)
+        Type(s.Controls("TextAcc_no"), "0002")
+        Assert.False(s.Controls("TextName").Enabled)
+        Type(s.Controls("TextAcc_no"), "00003")
+        Type(s.Controls("TextAmount"), "499")
+        Assert.Equal("", s.Controls("TextDate").Text)
+        Assert.Equal({"รหัสบัญชีซ้ำ....โปรดตรวจสอบ", "เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก", "ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท"}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub DepositAddsToBalanceOfThatAccountOnly()
+        Seed()
+        Dim s = Open(Of menu2)("cmdMenu2")
+        Type(s.Controls("TextAcc_no"), "00001")
+        Assert.Equal("name", s.Controls("TextName").Text)
+        Assert.Equal("1,500.00", s.Controls("TextBalance").Text)
+        Type(s.Controls("TextAmount"), "250")
+        Assert.Equal("1,750.00", s.Controls("TextBalance").Text)
+        Click(s, "cmdSave")
+        Assert.Equal({Account1.Replace("1500", "1750"), Account2}, Lines("acc-mas.txt"))
+        Assert.Matches("^""00001"",""[^""]+"",""[^""]+"",""D"",250$", Lines("acc-trn.txt").Single())
+    End Sub
+
+    <Fact>
+    Public Sub WithdrawTakesFromBalanceButNotMoreThanIt()
+        Seed()
+        Dim s = Open(Of menu3)("cmdMenu3")
+        Type(s.Controls("TextAcc_no"), "00001")
+        Type(s.Controls("TextAmount"), "2000")
+        Assert.Equal("1,500.00", s.Controls("TextBalance").Text)
+        Type(s.Controls("TextAmount"), "200")
+        Assert.Equal("1,300.00", s.Controls("TextBalance").Text)
+        Click(s, "cmdSave")
+        Assert.Equal({Account1.Replace("1500", "1300"), Account2}, Lines("acc-mas.txt"))
+        Assert.Matches("^""00001"",""[^""]+"",""[^""]+"",""W"",200$", Lines("acc-trn.txt").Single())
+        Assert.Equal("Error...กรุณากรอกยอดเงินถอนใหม่", Messages.First())
+    End Sub
+
+    <Fact>
+    Public Sub StatementListsTheAccountsTransactions()
+        Seed()
+        IO.File.WriteAllLines(Drive("acc-trn.txt"), {
+            """00001"",""12/16/2026"",""09:00:00"",""C"",1500", """00002"",""12/16/2026"",""09:01:00"",""C"",900",
+            """00001"",""12/16/2026"",""09:05:00"",""D"",250", """00001"",""12/17/2026"",""10:00:00"",""W"",200",
+            """00001"",""12/18/2026"",""11:30:00"",""X"",1550"})
+        Dim s = Open(Of menu4)("cmdMenu4")
+        Type(s.Controls("TextAcc_no"), "00001")
+        Assert.Equal("1,500.00", s.Controls("TextBalance").Text)
+        Assert.Equal("12/16/2026  09:00:00  Create Acc.       1,500.00+" & vbCrLf &
+                     "12/16/2026  09:05:00  Deposit             250.00+" & vbCrLf &
+                     "12/17/2026  10:00:00  Withdrawal          200.00-" & vbCrLf &
+                     "12/18/2026  11:30:00  Closed            1,550.00-" & vbCrLf, s.Controls("TextListing").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClosedAccountIsZeroedAndNoLongerFound()
+        Seed()
+        Dim s = Open(Of menu5)("cmdMenu5")
+        Type(s.Controls("TextAcc_no"), "00001")
+        Assert.Equal("1,500.00", s.Controls("TextAmount").Text)
+        Click(s, "cmdSave")
+        Assert.Equal({"""00001"",""name"",""phone"",0,""Closed""", Account2}, Lines("acc-mas.txt"))
+        Assert.Matches("^""00001"",""[^""]+"",""[^""]+"",""X"",1500$", Lines("acc-trn.txt").Single())
+        Type(Open(Of menu2)("cmdMenu2").Controls("TextAcc_no"), "00001")
+        Type(Open(Of menu3)("cmdMenu3").Controls("TextAcc_no"), "00001")
+        Assert.Equal({NotFound, NotFound}, Messages.Skip(1))
+    End Sub
+End Class
