@@ -1,5 +1,3 @@
-Imports System.Diagnostics
-
 ''' <summary>Runs the programs themselves, as their start commands do.</summary>
 Public Class ProgramTests
     Inherits UiTest
