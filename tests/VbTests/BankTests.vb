@@ -50,7 +50,7 @@ Public Class BankTests
     End Sub
 
     <Fact>
-    Public Sub OpenAccountRefusesTakenShortNumbersAndSmallAmounts()
+    Public Sub OpenAccountRefusesTakenShortNumbersBadAmountsAndGaps()
         Seed()
         Dim s = Open(Of menu1)("cmdMenu1")
         Type(s.Controls("TextAcc_no"), "00001")
@@ -58,9 +58,13 @@ Public Class BankTests
         Type(s.Controls("TextAcc_no"), "0002")
         Assert.False(s.Controls("TextName").Enabled)
         Type(s.Controls("TextAcc_no"), "00003")
+        Type(s.Controls("TextAmount"), "abc")
         Type(s.Controls("TextAmount"), "499")
         Assert.Equal("", s.Controls("TextDate").Text)
-        Assert.Equal({"รหัสบัญชีซ้ำ....โปรดตรวจสอบ", "เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก", "ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท"}, Messages)
+        Click(s, "cmdSave")
+        Assert.Equal({Account1, Account2}, Lines("acc-mas.txt"))
+        Assert.Equal({"รหัสบัญชีซ้ำ....โปรดตรวจสอบ", "เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก", "กรุณากรอกข้อมูลให้ถูกต้อง..",
+                      "ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท", "กรุณากรอกข้อมูลให้ครบถ้วน"}, Messages)
     End Sub
 
     <Fact>
