@@ -1,10 +1,12 @@
 Public Class menu1
 
     Dim mAcc_no As String = ""
+    Dim mName, mTel, mStatus As String
+    Dim mBalance As Double
     Dim mFound As Boolean = False
     Dim mAmount As Double
     ''' <summary>
-    ''' Set once at form creation, so every entry shows this date while TimeOfDay is read fresh.
+    ''' Read again when an amount is accepted, so the date matches the TimeOfDay read beside it.
     ''' </summary>
     Dim mDate As Date = Date.Now
 
@@ -15,17 +17,24 @@ Public Class menu1
         If st.Length <> 5 Then
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
         Else
-            FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
-            Do While Not EOF(1)
-                ' Input reads one comma-separated field per call, not one record, so each of the
-                ' five fields written by cmdSave_Click is compared in turn.
-                Input(1, mAcc_no)
-                If mAcc_no = TextAcc_no.Text Then
-                    mFound = True
-                    Exit Do
-                End If
-            Loop
-            FileClose(1)
+            ' Before the first account is saved there is no master file, and every number is free.
+            If My.Computer.FileSystem.FileExists("d://acc-mas.txt") Then
+                FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
+                Do While Not EOF(1)
+                    ' Input reads one comma-separated field per call, not one record, so all five
+                    ' fields written by cmdSave_Click are read and only the account number is compared.
+                    Input(1, mAcc_no)
+                    Input(1, mName)
+                    Input(1, mTel)
+                    Input(1, mBalance)
+                    Input(1, mStatus)
+                    If mAcc_no = TextAcc_no.Text Then
+                        mFound = True
+                        Exit Do
+                    End If
+                Loop
+                FileClose(1)
+            End If
 
             If mFound Then
                 MessageBox.Show("รหัสบัญชีซ้ำ....โปรดตรวจสอบ")
@@ -47,11 +56,15 @@ Public Class menu1
 
         If st = "" Or Not IsNumeric(st) Then
             MessageBox.Show("กรุณากรอกข้อมูลให้ถูกต้อง..")
+            ' A refused amount is cleared, so cmdSave_Click finds it missing.
+            TextAmount.Clear()
         Else
             mAmount = CDbl(st)
             If mAmount < 500 Then
                 MessageBox.Show("ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท")
+                TextAmount.Clear()
             Else
+                mDate = Date.Now
                 TextDate.Text = mDate.Date
                 TextTime.Text = TimeOfDay
                 ' For example 1500 becomes "1,500.00"; cmdSave_Click converts it back with CDbl.

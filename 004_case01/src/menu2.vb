@@ -2,8 +2,7 @@ Imports System
 
 Public Class menu2
     ''' <summary>
-    ''' Captured once when the form is created, so the date shown is the form's opening date, while
-    ''' the time is read fresh each time.
+    ''' Read again each time the date is shown, so it matches the TimeOfDay read beside it.
     ''' </summary>
     Dim mDate As Date = Date.Now
     Dim mAcc_no, mName, mTel, mStatus As String
@@ -15,23 +14,26 @@ Public Class menu2
         If str.Length <> 5 Then
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
         Else
-            FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
-            While Not EOF(1)
-                Input(1, mAcc_no)
-                Input(1, mName)
-                Input(1, mTel)
-                ' Each record is five fields in this order; all five are read even for a
-                ' non-matching record so the next read starts on an account number.
-                Input(1, mBalance)
-                Input(1, mStatus)
-                ' Only an Active account counts; any other status is reported as not found.
-                If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
-                    mFound = True
-                    TextAcc_no.Enabled = False
-                    Exit While
-                End If
-            End While
-            FileClose(1)
+            ' Before the first account is opened there is no master file, and nothing is found.
+            If My.Computer.FileSystem.FileExists("d://acc-mas.txt") Then
+                FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
+                While Not EOF(1)
+                    Input(1, mAcc_no)
+                    Input(1, mName)
+                    Input(1, mTel)
+                    ' Each record is five fields in this order; all five are read even for a
+                    ' non-matching record so the next read starts on an account number.
+                    Input(1, mBalance)
+                    Input(1, mStatus)
+                    ' Only an Active account counts; any other status is reported as not found.
+                    If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
+                        mFound = True
+                        TextAcc_no.Enabled = False
+                        Exit While
+                    End If
+                End While
+                FileClose(1)
+            End If
             If mFound = False Then
                 MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")
             Else
@@ -40,6 +42,7 @@ Public Class menu2
                 'The number is found goes next 
                 TextEnabled() 'enable text
                 'Show date time
+                mDate = Date.Now
                 TextDate.Text = mDate.Date
                 TextTime.Text = TimeOfDay
                 'set the value
@@ -51,10 +54,13 @@ Public Class menu2
     End Sub
 
     Private Sub TextAmount_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles TextAmount.Validating
-        If TextAmount.Text = "" Then
+        If TextAmount.Text = "" Or Not IsNumeric(TextAmount.Text) Then
             MessageBox.Show("กรุณากรอกยอดเงินฝาก...")
+            ' A refused amount is cleared, so cmdSave_Click finds it missing.
+            TextAmount.Clear()
         Else
             'Show date time in textbox
+            mDate = Date.Now
             TextDate.Text = mDate.Date
             TextTime.Text = TimeOfDay
             'Confirm amount and recomputing the balance

@@ -14,28 +14,32 @@ Public Class menu3
         mFound = False
         ' Each master record is five fields read in this order; it must match the WriteLine order
         ' used when rewriting the master.
-        FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
-        Do While Not EOF(1)
-            Input(1, mAcc_no)
-            Input(1, mName)
-            Input(1, mTel)
-            Input(1, mBalance)
-            Input(1, mStatus)
-            ' Only an Active record matches; the same number with any other status counts as not
-            ' found.
-            If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
-                mFound = True  'พบ
-                TextAcc_no.Enabled = False
-                Exit Do
-            End If
-        Loop
-        FileClose(1)
+        ' Before the first account is opened there is no master file, and nothing is found.
+        If My.Computer.FileSystem.FileExists("d://acc-mas.txt") Then
+            FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Input(1, mAcc_no)
+                Input(1, mName)
+                Input(1, mTel)
+                Input(1, mBalance)
+                Input(1, mStatus)
+                ' Only an Active record matches; the same number with any other status counts as not
+                ' found.
+                If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
+                    mFound = True  'พบ
+                    TextAcc_no.Enabled = False
+                    Exit Do
+                End If
+            Loop
+            FileClose(1)
+        End If
         If mFound = False Then   'ตรวจสอบการเปิดบัญชีปกติ 
             MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")
             Exit Sub
         End If
         TextName.Text = mName
         TextBalance.Text = Format$(mBalance, "#,##0.00")
+        mDate = Date.Now
         TextDate.Text = mDate.Date
         TextTime.Text = TimeOfDay
         TextEnabled()
@@ -46,8 +50,10 @@ Public Class menu3
         If TextAmount.Text = "" Then
             MessageBox.Show("กรุณากรอกยอดเงินถอน...")
             Exit Sub
-        ElseIf CDbl(TextAmount.Text) > CDbl(TextBalance.Text) Then
+        ElseIf Not IsNumeric(TextAmount.Text) OrElse CDbl(TextAmount.Text) > CDbl(TextBalance.Text) Then
             MessageBox.Show("Error...กรุณากรอกยอดเงินถอนใหม่")
+            ' A refused amount is cleared, so cmdSave_Click finds it missing.
+            TextAmount.Clear()
             Exit Sub
         End If
         Dim mAmount As Double = 0
@@ -69,6 +75,11 @@ Public Class menu3
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
+        ' Nothing is saved until an account is found and an amount accepted.
+        If TextAmount.Text = "" Or TextDate.Text = "" Or TextTime.Text = "" Then
+            MessageBox.Show("กรุณากรอกข้อมูลให้ครบถ้วน")
+            Exit Sub
+        End If
         'บันทึกไฟล์ถอนเงิน
         FileOpen(2, "d:\acc-trn.txt", OpenMode.Append)
         WriteLine(2, TextAcc_no.Text, TextDate.Text,

@@ -24,25 +24,28 @@ Public Class menu4
         End If
 
         'ถ้าเป็น 5 หลัก
-        FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
-        ' Each record holds five fields in this order: account, name, phone, balance, status; the
-        ' reads must follow the file's field order.
-        Do While Not EOF(1)
-            Input(1, mAcc_no)
-            Input(1, mName)
-            Input(1, mTel)
-            Input(1, mBalance)
-            Input(1, mStatus)
-            ' Compared as text, so the file's account numbers must carry the same leading zeros as
-            ' the five-digit entry.
-            If mAcc_no = TextAcc_no.Text Then
-                mFound = True
-                ' Locked after a match; Return re-enables it.
-                TextAcc_no.Enabled = False
-                Exit Do
-            End If
-        Loop
-        FileClose(1)
+        ' Before the first account is opened there is no master file, and nothing is found.
+        If My.Computer.FileSystem.FileExists("d://acc-mas.txt") Then
+            FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
+            ' Each record holds five fields in this order: account, name, phone, balance, status; the
+            ' reads must follow the file's field order.
+            Do While Not EOF(1)
+                Input(1, mAcc_no)
+                Input(1, mName)
+                Input(1, mTel)
+                Input(1, mBalance)
+                Input(1, mStatus)
+                ' Compared as text, so the file's account numbers must carry the same leading zeros as
+                ' the five-digit entry.
+                If mAcc_no = TextAcc_no.Text Then
+                    mFound = True
+                    ' Locked after a match; Return re-enables it.
+                    TextAcc_no.Enabled = False
+                    Exit Do
+                End If
+            Loop
+            FileClose(1)
+        End If
 
         If mFound = False Then
             MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")

@@ -13,27 +13,31 @@ Public Class menu5
         Else
             ' Cleared before each search so a failed lookup leaves Save refusing to run.
             mFound = False
-            FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
-            While Not EOF(1)
-                ' Each record is five fields in this order; the save rewrite writes them back in
-                ' the same order.
-                Input(1, mAcc_no)
-                Input(1, mName)
-                Input(1, mTel)
-                Input(1, mBalance)
-                Input(1, mStatus)
-                If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
-                    mFound = True
-                    TextAcc_no.Enabled = False
-                    Exit While
-                End If
-            End While
-            FileClose(1)
+            ' Before the first account is opened there is no master file, and nothing is found.
+            If My.Computer.FileSystem.FileExists("d://acc-mas.txt") Then
+                FileOpen(1, "d://acc-mas.txt", OpenMode.Input)
+                While Not EOF(1)
+                    ' Each record is five fields in this order; the save rewrite writes them back in
+                    ' the same order.
+                    Input(1, mAcc_no)
+                    Input(1, mName)
+                    Input(1, mTel)
+                    Input(1, mBalance)
+                    Input(1, mStatus)
+                    If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
+                        mFound = True
+                        TextAcc_no.Enabled = False
+                        Exit While
+                    End If
+                End While
+                FileClose(1)
+            End If
 
             If mFound = False Then
                 MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")
             Else
                 TextAcc_no.Enabled = False
+                mDate = Date.Now
                 TextDate.Text = mDate.Date
                 TextTime.Text = TimeOfDay
                 TextDate.Enabled = True
@@ -92,6 +96,8 @@ Public Class menu5
                             "พร้อมยอดเงินที่ถอนในบัญชีทั้งหมด....")
 
             mBalance = 0.0
+            ' The closed account is done with; Save waits for the next account to be found.
+            mFound = False
             TextDefalt()
 
         End If

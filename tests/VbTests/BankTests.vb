@@ -6,7 +6,7 @@ Public Class BankTests
 
     Private Const NotFound = "ไม่พบเลขที่บัญชีดังกล่าว...."
     Private Const Account1 = """00001"",""name"",""phone"",1500,""Active"""
-    Private Const Account2 = """00002"",""other"",""0899"",900,""Active"""
+    Private Const Account2 = """00002"",""other"",""0899"",10000,""Active"""
     Private ReadOnly Menu As New menuMain()
 
     Public Sub New()
@@ -37,6 +37,8 @@ Public Class BankTests
 
     <Fact>
     Public Sub OpenAccountWritesMasterAndTransaction()
+        ' The first account is opened before the master file exists.
+        IO.File.Delete(Drive("acc-mas.txt"))
         Dim s = Open(Of menu1)("cmdMenu1")
         Type(s.Controls("TextAcc_no"), "00001")
         Type(s.Controls("TextName"), "name")
@@ -57,13 +59,21 @@ Public Class BankTests
         Assert.False(s.Controls("TextName").Enabled)
         Type(s.Controls("TextAcc_no"), "0002")
         Assert.False(s.Controls("TextName").Enabled)
-        Type(s.Controls("TextAcc_no"), "00003")
+        ' 10000 is another account's balance, not an account number, so it is free.
+        Type(s.Controls("TextAcc_no"), "10000")
+        Assert.True(s.Controls("TextName").Enabled)
         Type(s.Controls("TextAmount"), "abc")
         Type(s.Controls("TextAmount"), "499")
         Assert.Equal("", s.Controls("TextDate").Text)
         Click(s, "cmdSave")
+        Type(s.Controls("TextName"), "name")
+        Type(s.Controls("TextTel"), "phone")
+        Type(s.Controls("TextAmount"), "1500")
+        Type(s.Controls("TextAmount"), "499")
+        Click(s, "cmdSave")
         Assert.Equal({Account1, Account2}, Lines("acc-mas.txt"))
         Assert.Equal({"รหัสบัญชีซ้ำ....โปรดตรวจสอบ", "เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก", "กรุณากรอกข้อมูลให้ถูกต้อง..",
+                      "ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท", "กรุณากรอกข้อมูลให้ครบถ้วน",
                       "ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท", "กรุณากรอกข้อมูลให้ครบถ้วน"}, Messages)
     End Sub
 
@@ -74,6 +84,9 @@ Public Class BankTests
         Type(s.Controls("TextAcc_no"), "00001")
         Assert.Equal("name", s.Controls("TextName").Text)
         Assert.Equal("1,500.00", s.Controls("TextBalance").Text)
+        Type(s.Controls("TextAmount"), "abc")
+        Click(s, "cmdSave")
+        Assert.Equal({"กรุณากรอกยอดเงินฝาก...", "กรุณากรอกข้อมูลให้ครบถ้วน"}, Messages)
         Type(s.Controls("TextAmount"), "250")
         Assert.Equal("1,750.00", s.Controls("TextBalance").Text)
         Click(s, "cmdSave")
@@ -85,15 +98,21 @@ Public Class BankTests
     Public Sub WithdrawTakesFromBalanceButNotMoreThanIt()
         Seed()
         Dim s = Open(Of menu3)("cmdMenu3")
+        Click(s, "cmdSave")
         Type(s.Controls("TextAcc_no"), "00001")
+        Type(s.Controls("TextAmount"), "abc")
         Type(s.Controls("TextAmount"), "2000")
         Assert.Equal("1,500.00", s.Controls("TextBalance").Text)
+        Click(s, "cmdSave")
+        Assert.False(IO.File.Exists(Drive("acc-trn.txt")))
         Type(s.Controls("TextAmount"), "200")
         Assert.Equal("1,300.00", s.Controls("TextBalance").Text)
         Click(s, "cmdSave")
         Assert.Equal({Account1.Replace("1500", "1300"), Account2}, Lines("acc-mas.txt"))
         Assert.Matches("^""00001"",""[^""]+"",""[^""]+"",""W"",200$", Lines("acc-trn.txt").Single())
-        Assert.Equal("Error...กรุณากรอกยอดเงินถอนใหม่", Messages.First())
+        Click(s, "cmdSave")
+        Assert.Equal({"กรุณากรอกข้อมูลให้ครบถ้วน", "Error...กรุณากรอกยอดเงินถอนใหม่", "Error...กรุณากรอกยอดเงินถอนใหม่",
+                      "กรุณากรอกข้อมูลให้ครบถ้วน", "บันทึกรายการถอนเงิน และอัปเดตยอดเงินคงเหลือเป็นที่เรียบร้อย...", "กรุณากรอกข้อมูลให้ครบถ้วน"}, Messages)
     End Sub
 
     <Fact>
@@ -121,8 +140,19 @@ Public Class BankTests
         Click(s, "cmdSave")
         Assert.Equal({"""00001"",""name"",""phone"",0,""Closed""", Account2}, Lines("acc-mas.txt"))
         Assert.Matches("^""00001"",""[^""]+"",""[^""]+"",""X"",1500$", Lines("acc-trn.txt").Single())
+        Click(s, "cmdSave")
         Type(Open(Of menu2)("cmdMenu2").Controls("TextAcc_no"), "00001")
         Type(Open(Of menu3)("cmdMenu3").Controls("TextAcc_no"), "00001")
-        Assert.Equal({NotFound, NotFound}, Messages.Skip(1))
+        Assert.Equal({"กรุณากรอกเลขที่บัญชี", NotFound, NotFound}, Messages.Skip(1))
+    End Sub
+
+    <Fact>
+    Public Sub LookupsBeforeAnyAccountFindNothing()
+        IO.File.Delete(Drive("acc-mas.txt"))
+        Type(Open(Of menu2)("cmdMenu2").Controls("TextAcc_no"), "00001")
+        Type(Open(Of menu3)("cmdMenu3").Controls("TextAcc_no"), "00001")
+        Type(Open(Of menu4)("cmdMenu4").Controls("TextAcc_no"), "00001")
+        Type(Open(Of menu5)("cmdMenu5").Controls("TextAcc_no"), "00001")
+        Assert.Equal({NotFound, NotFound, NotFound, NotFound}, Messages)
     End Sub
 End Class
