@@ -350,8 +350,9 @@ namespace @string
 			txtLower.Text = txtInput.ToLower();
 			txtTrim.Text = txtInput.Trim();
 			txtInsert.Text = txtInput.Insert(0, "I'm studying");
-			txtRemove.Text = txtInput.Remove(0, 4);
-			txtSubstring.Text = txtInput.Substring(1, 2);
+			// Text too short for Remove(0, 4) or Substring(1, 2) leaves that result empty.
+			txtRemove.Text = txtInput.Length >= 4 ? txtInput.Remove(0, 4) : "";
+			txtSubstring.Text = txtInput.Length >= 3 ? txtInput.Substring(1, 2) : "";
 			txtIndexOf.Text = Conversions.ToString(txtInput.IndexOf("Pro"));
 			if (Operators.CompareString(txtIndexOf.Text, "-1", false) == 0) {
 				txtIndexOf.Text = "Not found...";

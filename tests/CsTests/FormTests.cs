@@ -23,6 +23,9 @@ public class FormTests
         Click(f, "Button1");
         Assert.Equal("Not found...", f.Controls["txtIndexOf"].Text);
         Assert.Equal("This value is number", f.Controls["txtIsNumber"].Text);
+        f.Controls["TextString"].Text = "VB";
+        Click(f, "Button1");
+        Assert.Equal(new[] { "2", "", "", "Visual Basic" }, Array.ConvertAll(new[] { "txtLength", "txtRemove", "txtSubstring", "txtReplace" }, n => f.Controls[n].Text));
         f.Dispose();
     }
 
