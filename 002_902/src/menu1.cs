@@ -273,16 +273,16 @@ namespace _9_02
         [MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
         private void BtnSave_Click(object sender, EventArgs e)
         {
+            // The price is converted before the file is opened, so text that is not a number
+            // throws here, leaving the fields unchanged and file number 1 free.
+            double price = Conversions.ToDouble(TextBox4.Text);
             // Appending keeps every earlier record, and each save adds one line to the end of the
             // file. File number 1 is shared, so it must be closed before the next save reopens it.
             FileSystem.FileOpen(1, @"d:\comSet.txt", OpenMode.Append);
             // WriteLine writes the three text fields as quoted strings and the price as a number,
-            // separated by commas, so the file can be read back field by field. The price is
-            // converted before anything is written, and text that is not a number throws here,
-            // leaving the fields unchanged.
-            FileSystem.WriteLine(1, TextBox1.Text, TextBox2.Text, TextBox3.Text, Conversions.ToDouble(TextBox4.Text));
-            // Closing here flushes the line and frees file number 1. If the conversion above
-            // throws, this line is skipped and the number stays open.
+            // separated by commas, so the file can be read back field by field.
+            FileSystem.WriteLine(1, TextBox1.Text, TextBox2.Text, TextBox3.Text, price);
+            // Closing here flushes the line and frees file number 1.
             FileSystem.FileClose(1);
             TextBox1.Clear();
             TextBox2.Clear();

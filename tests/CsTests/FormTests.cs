@@ -37,6 +37,8 @@ public class FormTests
         Environment.CurrentDirectory = folder;
         var f = new _9_02.menu1();
         f.Show();
+        f.Controls["TextBox4"].Text = "abc";
+        Assert.ThrowsAny<InvalidCastException>(() => Click(f, "BtnSave"));
         foreach (var set in new[] { new[] { "ThinkPad", "Core i5", "8GB", "25900" }, new[] { "IdeaPad", "Ryzen 5", "16GB", "19990" } })
         {
             for (int i = 0; i < 4; i++) f.Controls["TextBox" + (i + 1)].Text = set[i];
