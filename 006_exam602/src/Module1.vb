@@ -5,8 +5,8 @@ Module Module1
         For i = 1 To 5
             Console.WriteLine()
             Console.Write("[Round " & i & "] Enter value : ")
-            ' Implicit conversion; non-numeric input throws.
-            x = Console.ReadLine()
+            ' Val reads the leading number; non-numeric text or an empty line counts as 0.
+            x = Val(Console.ReadLine())
             ' Zero or negative input prints no asterisks.
             For j = 1 To x
                 Console.Write("*")

@@ -26,9 +26,9 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub EachRoundPrintsAsManyStarsAsTyped()
-        Dim lines = Run("exam602.exe", "3" & vbLf & "0" & vbLf & "1" & vbLf & "5" & vbLf & "2" & vbLf & vbLf).
+        Dim lines = Run("exam602.exe", "3" & vbLf & "0" & vbLf & "abc" & vbLf & "5" & vbLf & "2" & vbLf & vbLf).
             Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-        Assert.Equal({"[Round 1] Enter value : ***", "[Round 2] Enter value : ", "[Round 3] Enter value : *",
+        Assert.Equal({"[Round 1] Enter value : ***", "[Round 2] Enter value : ", "[Round 3] Enter value : ",
                       "[Round 4] Enter value : *****", "[Round 5] Enter value : **"}, lines)
     End Sub
 
