@@ -34,7 +34,7 @@ Public Class Form1
         txtYear2.Text = dtnow.Year + 543
 
         '9. เวลา ข้อความ 
-        txtTime.Text = TimeOfDay
+        txtTime.Text = dtnow.ToLongTimeString()
 
         '10. แสดงค่าชั่วโมง นาที วินาที
         txtHour.Text = dtnow.Hour
