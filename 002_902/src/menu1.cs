@@ -3,7 +3,6 @@ using System.Collections.Generic;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Drawing;
-using System.Linq;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -63,34 +62,28 @@ namespace _9_02
                 // the buffer would grow.
                 if (list.Count == list.Capacity)
                 {
+                    int j = 0;
+                    // Live entries are moved down to index j in their original order. For
+                    // example, with 4 entries of which the 2nd is dead, j ends at 3 and only
+                    // the last slot is removed.
+                    for (int i = 0; i < list.Count; i++)
                     {
-                        var withBlock = list;
-                        int i;
-                        int j = 0;
-                        int loopTo = list.Count - 1;
-                        // Live entries are moved down to index j in their original order. For
-                        // example, with 4 entries of which the 2nd is dead, j ends at 3 and only
-                        // the last slot is removed.
-                        for (i = j; i <= loopTo; i++)
+                        if (list[i].IsAlive)
                         {
-                            var wr = list[i];
-                            if (wr.IsAlive)
-                            {
-                                if (i != j)
-                                    list[j] = list[i];
-                                j = checked(j + 1);
-                            }
+                            if (i != j)
+                                list[j] = list[i];
+                            j++;
                         }
-                        withBlock.RemoveRange(j, checked(list.Count - j));
-                        // Shrinking capacity to the live count means the next add triggers another
-                        // sweep once the list fills again.
-                        withBlock.Capacity = list.Count;
                     }
+                    list.RemoveRange(j, list.Count - j);
+                    // Shrinking capacity to the live count means the next add triggers another
+                    // sweep once the list fills again.
+                    list.Capacity = list.Count;
                 }
 
                 // A weak reference lets the form be collected even though this static list still
                 // tracks it.
-                list.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));
+                list.Add(new WeakReference(value));
             }
         }
 
@@ -101,7 +94,7 @@ namespace _9_02
             {
                 // Only managed components are released, and only when called from Dispose rather
                 // than from a finalizer.
-                if (disposing && components is object)
+                if (disposing && components != null)
                 {
                     components.Dispose();
                 }
@@ -133,7 +126,7 @@ namespace _9_02
             // Label6
             // 
             Label6.AutoSize = true;
-            Label6.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(0));
+            Label6.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, 0);
             Label6.Location = new Point(85, 148);
             Label6.Name = "Label6";
             Label6.Size = new Size(46, 27);
@@ -143,7 +136,7 @@ namespace _9_02
             // Label5
             // 
             Label5.AutoSize = true;
-            Label5.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(0));
+            Label5.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, 0);
             Label5.Location = new Point(85, 108);
             Label5.Name = "Label5";
             Label5.Size = new Size(44, 27);
@@ -153,7 +146,7 @@ namespace _9_02
             // Label2
             // 
             Label2.AutoSize = true;
-            Label2.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(0));
+            Label2.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, 0);
             Label2.Location = new Point(85, 68);
             Label2.Name = "Label2";
             Label2.Size = new Size(42, 27);
@@ -162,7 +155,7 @@ namespace _9_02
             // 
             // BtnCancel
             // 
-            BtnCancel.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            BtnCancel.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, 222);
             BtnCancel.Location = new Point(160, 220);
             BtnCancel.Name = "BtnCancel";
             BtnCancel.Size = new Size(129, 43);
@@ -172,7 +165,7 @@ namespace _9_02
             // 
             // BtnSave
             // 
-            BtnSave.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            BtnSave.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, 222);
             BtnSave.Location = new Point(305, 220);
             BtnSave.Name = "BtnSave";
             BtnSave.Size = new Size(101, 43);
@@ -183,7 +176,7 @@ namespace _9_02
             // Label1
             // 
             Label1.AutoSize = true;
-            Label1.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(0));
+            Label1.Font = new Font("TH SarabunPSK", 18.0f, FontStyle.Regular, GraphicsUnit.Point, 0);
             Label1.Location = new Point(85, 25);
             Label1.Name = "Label1";
             Label1.Size = new Size(59, 27);
@@ -192,7 +185,7 @@ namespace _9_02
             // 
             // TextBox1
             // 
-            TextBox1.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            TextBox1.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, 222);
             TextBox1.Location = new Point(169, 27);
             TextBox1.Name = "TextBox1";
             TextBox1.Size = new Size(120, 27);
@@ -200,7 +193,7 @@ namespace _9_02
             // 
             // TextBox2
             // 
-            TextBox2.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            TextBox2.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, 222);
             TextBox2.Location = new Point(169, 70);
             TextBox2.Name = "TextBox2";
             TextBox2.Size = new Size(168, 27);
@@ -208,7 +201,7 @@ namespace _9_02
             // 
             // TextBox3
             // 
-            TextBox3.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            TextBox3.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, 222);
             TextBox3.Location = new Point(169, 110);
             TextBox3.Name = "TextBox3";
             TextBox3.Size = new Size(120, 27);
@@ -216,7 +209,7 @@ namespace _9_02
             // 
             // TextBox4
             // 
-            TextBox4.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            TextBox4.Font = new Font("Tahoma", 12.0f, FontStyle.Regular, GraphicsUnit.Point, 222);
             TextBox4.Location = new Point(169, 150);
             TextBox4.Name = "TextBox4";
             TextBox4.Size = new Size(120, 27);
