@@ -1,7 +1,5 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System;
-using System.Runtime.CompilerServices;
 
 namespace @string
 {
@@ -23,9 +21,7 @@ namespace @string
 			lock (__ENCList) {
 				if (__ENCList.Count == __ENCList.Capacity) {
 					int index = 0;
-					int i = 0;
-					int loopTo = __ENCList.Count - 1;
-					for (i = 0; i <= loopTo; i++) {
+					for (int i = 0; i < __ENCList.Count; i++) {
 						if (__ENCList[i].IsAlive) {
 							if (i != index)
 								__ENCList[index] = __ENCList[i];
@@ -35,7 +31,7 @@ namespace @string
 					__ENCList.RemoveRange(index, __ENCList.Count - index);
 					__ENCList.Capacity = __ENCList.Count;
 				}
-				__ENCList.Add(new System.WeakReference(RuntimeHelpers.GetObjectValue(value)));
+				__ENCList.Add(new System.WeakReference(value));
 			}
 		}
 
@@ -45,7 +41,7 @@ namespace @string
 		{
 			try {
 				if (disposing) {
-					if ((components != null)) {
+					if (components != null) {
 						components.Dispose();
 					}
 				}
@@ -345,7 +341,7 @@ namespace @string
 		private void Button1_Click(object sender, EventArgs e)
 		{
 			txtInput = TextString.Text;
-			txtLength.Text = Conversions.ToString(txtInput.Length);
+			txtLength.Text = txtInput.Length.ToString();
 			txtUpper.Text = txtInput.ToUpper();
 			txtLower.Text = txtInput.ToLower();
 			txtTrim.Text = txtInput.Trim();
@@ -353,8 +349,8 @@ namespace @string
 			// Text too short for Remove(0, 4) or Substring(1, 2) leaves that result empty.
 			txtRemove.Text = txtInput.Length >= 4 ? txtInput.Remove(0, 4) : "";
 			txtSubstring.Text = txtInput.Length >= 3 ? txtInput.Substring(1, 2) : "";
-			txtIndexOf.Text = Conversions.ToString(txtInput.IndexOf("Pro"));
-			if (Operators.CompareString(txtIndexOf.Text, "-1", false) == 0) {
+			txtIndexOf.Text = txtInput.IndexOf("Pro").ToString();
+			if (txtIndexOf.Text == "-1") {
 				txtIndexOf.Text = "Not found...";
 			}
 			if (!Information.IsNumeric(txtInput)) {
