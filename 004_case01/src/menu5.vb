@@ -6,9 +6,9 @@ Public Class menu5
     Dim mFound As Boolean = False
 
     Private Sub TextAcc_no_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles TextAcc_no.Validating
-        Dim aLen As String = TextAcc_no.Text
+        Dim str As String = TextAcc_no.Text
         ' The mask accepts digits only, so a length of 5 means every position is filled.
-        If Not (aLen.Length = 5) Then
+        If Not (str.Length = 5) Then
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
         Else
             ' Cleared before each search so a failed lookup leaves Save refusing to run.
